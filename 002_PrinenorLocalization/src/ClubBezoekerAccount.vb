@@ -1,0 +1,7 @@
+''' <summary>
+''' SelecteerClublidRelatie is 0 and AnderAccountGekoppeld is 1.
+''' </summary>
+Public Enum ClubBezoekerAccount
+    SelecteerClublidRelatie
+    AnderAccountGekoppeld
+End Enum

@@ -1,0 +1,23 @@
+Public Class LocalizationAlgemeen
+    ''' <summary>
+    ''' Returns "Namespace.Enum.Member" for each member of every public enum in this assembly.
+    ''' Members with the same name in different enums still get distinct keys.
+    ''' </summary>
+    Private Function GetEnumValues() As List(Of String)
+        Dim listEnums As New List(Of String)
+        ' Type.IsPublic is false for nested types, so only top-level public enums are listed.
+        For Each e As Type In
+            Reflection.Assembly.GetExecutingAssembly.GetTypes _
+            .Where(Function(x) x.IsEnum AndAlso x.IsPublic).ToList
+            ' Assembly-qualified names begin with the full type name, so this prefix check keeps
+            ' only types in this namespace.
+            If e.AssemblyQualifiedName.StartsWith("Prinenor.Localization") = True Then
+                Dim names() As String = System.Enum.GetNames(e)
+                For Each mystr As String In names
+                    listEnums.Add(String.Format("{0}.{1}", e.FullName, mystr))
+                Next
+            End If
+        Next
+        Return listEnums
+    End Function
+End Class
