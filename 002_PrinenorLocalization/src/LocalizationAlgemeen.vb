@@ -3,7 +3,7 @@ Public Class LocalizationAlgemeen
     ''' Returns "Namespace.Enum.Member" for each member of every public enum in this assembly.
     ''' Members with the same name in different enums still get distinct keys.
     ''' </summary>
-    Private Function GetEnumValues() As List(Of String)
+    Public Function GetEnumValues() As List(Of String)
         Dim listEnums As New List(Of String)
         ' Type.IsPublic is false for nested types, so only top-level public enums are listed.
         For Each e As Type In
