@@ -61,6 +61,10 @@ namespace DrameRex.Droid
             global::Xamarin.Forms.Forms.Init(this, bundle);
 
             // Zorg dat alles via de DiContainer wordt opgehaald.
+            DiContainer.Register<IWebViewHelper, WebviewHelperAndroid>();
+            DiContainer.Register<IDeviceInfo, DeviceInfoAndroid>();
+            DiContainer.Register<IAppIconHelper, AppIconHelper>();
+            DiContainer.Register<IExceptionCategorieHelper, ExceptionCategorieHelperAndroid>();
             var app = DiContainer.Get<App>();
             LoadApplication(app);
 

@@ -1,0 +1,8 @@
+namespace DrameRex
+{
+    public interface IDeviceInfo
+    {
+        string AppVersie { get; }
+        string DeviceModel { get; }
+    }
+}

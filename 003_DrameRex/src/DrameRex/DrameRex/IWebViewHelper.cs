@@ -1,0 +1,7 @@
+namespace DrameRex
+{
+    public interface IWebViewHelper
+    {
+        void DeleteCookies();
+    }
+}
