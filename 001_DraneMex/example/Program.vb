@@ -2,14 +2,14 @@ Module Program
     Function Main(args As String()) As Integer
         Dim inv = CultureInfo.InvariantCulture
         Dim datum = If(args.Length > 0, args(0).ToDateOrNothing(inv), Nothing)
+        Dim zone = If(args.Length > 1, args(1).NothingOrTrimmedString(), Nothing)
         Dim bedrag = If(args.Length > 2, args(2).ToDecimalOrNothing(inv), Nothing)
-        If args.Length < 4 OrElse datum Is Nothing OrElse bedrag Is Nothing Then
+        If args.Length < 4 OrElse datum Is Nothing OrElse zone Is Nothing OrElse bedrag Is Nothing Then
             Console.WriteLine("Usage: DraneMex.Example <utc yyyy-MM-ddTHH:mm> <tzdb zone> <amount> <url> [culture, default nl-NL]")
             Return 1
         End If
         CultureInfo.CurrentCulture = New CultureInfo(If(args.Length > 4, args(4), "nl-NL"))
         Dim utc = Date.SpecifyKind(datum.Value, DateTimeKind.Utc)
-        Dim zone = args(1).NothingOrTrimmedString()
         Dim week = utc.GetIso8601WeekOfYear()
         Console.WriteLine("ISO week:          {0}", week)
         Try
