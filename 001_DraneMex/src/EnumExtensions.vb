@@ -13,11 +13,12 @@ Public Module EnumExtensions
         Dim result As New List(Of String)
         For Each name In namen
             name = name.Trim()
-            Dim attributes As DescriptionAttribute() = value.[GetType]().GetField(name).GetCustomAttributes(GetType(DescriptionAttribute), False)
-            If attributes.Length > 0 Then
+            Dim attributes As DescriptionAttribute() = value.[GetType]().GetField(name)?.GetCustomAttributes(GetType(DescriptionAttribute), False)
+            If attributes?.Length > 0 Then
                 result.Add(attributes(0).Description)
             Else
-                ' Names without a Description attribute fall back to the member name.
+                ' Names without a Description attribute fall back to the member name, and a value that
+                ' no member has to its number.
                 result.Add(name)
             End If
         Next

@@ -21,10 +21,12 @@ Public Class EnumExtensionsTests
         Assert.Equal({Kleur.Rood, Kleur.Groen, Kleur.Blauw}, EnumExtensions.GetValues(Of Kleur)().ToArray())
     End Sub
 
-    ' Each name of a combination takes its own Description, or its name when it has none.
+    ' Each name of a combination takes its own Description, or its name when it has none; a value
+    ' that no member has gives its number.
     <Theory>
     <InlineData(Rechten.Lezen Or Rechten.Schrijven, "Mag lezen, Schrijven")>
     <InlineData(Rechten.Schrijven Or Rechten.Verwijderen, "Schrijven, Verwijderen")>
+    <InlineData(CType(16, Rechten), "16")>
     Public Sub GetDescription_OfFlagsCombination(waarde As Rechten, tekst As String)
         Assert.Equal(tekst, waarde.GetDescription())
     End Sub

@@ -50,7 +50,7 @@ public class DrameRexTests : IClassFixture<Api>
         Assert.Equal(club == "onbekend", Config.KlantDetails == null);
         Assert.IsType<App>(Xamarin.Forms.Application.Current);
         Assert.Equal(Color.Argb(255, r, g, b), activity.Window.StatusBarColor);
-        Assert.Equal(theme, activity.ThemeResId);
+        Assert.Equal(theme, activity.Window.ThemeResId);
     }
 
     [Fact]

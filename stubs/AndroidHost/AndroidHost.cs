@@ -70,7 +70,7 @@ public static class AndroidHost
             int.Parse(settings["statusbar"]), settings["model"], int.Parse(settings["sdk"]));
 
         var webView = WebView();
-        var theme = typeof(Resource.Style).GetFields().FirstOrDefault(f => (int)f.GetValue(null) == activity.ThemeResId)?.Name;
+        var theme = typeof(Resource.Style).GetFields().FirstOrDefault(f => (int)f.GetValue(null) == activity.Window.ThemeResId)?.Name;
         Console.WriteLine($"club: {Config.KlantDetails?.ClubNaam ?? "(no details)"}");
         Console.WriteLine($"DeviceSize: {DeviceSize.ScreenWidth} x {DeviceSize.ScreenHeight}");
         Console.WriteLine($"status bar: {activity.Window.StatusBarColor}");

@@ -21,6 +21,12 @@ namespace Android.Views
         public WindowManagerFlags Flags { get; private set; }
         public Color StatusBarColor { get; private set; } = Color.Black;
 
+        /// <summary>
+        /// The style that the window's content was made with; 0 for the app's theme. A SetTheme after
+        /// the content view was set leaves it as it is.
+        /// </summary>
+        public int ThemeResId { get; internal set; }
+
         public void AddFlags(WindowManagerFlags flags) => Flags |= flags;
         public void ClearFlags(WindowManagerFlags flags) => Flags &= ~flags;
         public void SetStatusBarColor(Color color) => StatusBarColor = color;

@@ -120,6 +120,13 @@ namespace Xamarin.Forms.Platform.Android
         public static int ToolbarResource { get; set; }
         public static int TabLayoutResource { get; set; }
 
+        // Like the platform's own OnCreate, this sets the activity's content view, in its theme of now.
+        protected internal override void OnCreate(Bundle savedInstanceState)
+        {
+            base.OnCreate(savedInstanceState);
+            Window.ThemeResId = ThemeResId;
+        }
+
         protected void LoadApplication(Application application)
         {
             foreach (var element in ((IElementController)application.MainPage).Descendants())

@@ -54,10 +54,6 @@ namespace DrameRex.Droid
             if (statusBarHeight > 0)
                 DeviceSize.ScreenHeight -= Resources.GetDimensionPixelSize(statusBarHeight);
 
-            base.OnCreate(bundle);
-
-            AndroidAppLinks.Init(this);
-
             global::Xamarin.Forms.Forms.Init(this, bundle);
 
             // Zorg dat alles via de DiContainer wordt opgehaald.
@@ -66,7 +62,6 @@ namespace DrameRex.Droid
             DiContainer.Register<IAppIconHelper, AppIconHelper>();
             DiContainer.Register<IExceptionCategorieHelper, ExceptionCategorieHelperAndroid>();
             var app = DiContainer.Get<App>();
-            LoadApplication(app);
 
             // Voer ook de start methode uit.
             app.Start();
@@ -96,6 +91,13 @@ namespace DrameRex.Droid
                 if (GetContrastKleur(col) == Android.Graphics.Color.Black)
                     SetTheme(Resource.Style.HellobarsplashDark);
             }
+
+            // The theme must be set before base.OnCreate and LoadApplication make the views with it.
+            base.OnCreate(bundle);
+
+            AndroidAppLinks.Init(this);
+
+            LoadApplication(app);
         }
 
         public override void OnRequestPermissionsResult(int requestCode, string[] permissions, [GeneratedEnum] Android.Content.PM.Permission[] grantResults)
