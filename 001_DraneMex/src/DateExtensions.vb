@@ -12,9 +12,7 @@ Public Module DateExtensions
         ' Thursday falls in January gets week 1, not 53.
         If dow >= DayOfWeek.Monday AndAlso dow <= DayOfWeek.Wednesday Then [date] = [date].AddDays(3)
 
-        Dim res = cal.GetWeekOfYear([date], CalendarWeekRule.FirstFourDayWeek, DayOfWeek.Monday)
-
-        Return res
+        Return cal.GetWeekOfYear([date], CalendarWeekRule.FirstFourDayWeek, DayOfWeek.Monday)
     End Function
 
     <Extension()>

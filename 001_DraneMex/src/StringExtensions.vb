@@ -34,12 +34,11 @@ Public Module StringExtensions
     ''' </summary>
     <Extension()>
     Public Function IsInt(input As String) As Boolean
-        Dim inputString As String = input
-        Dim myInt As Integer = 0
+        Dim result As Integer
         ' This uses the current culture with NumberStyles.Integer. Surrounding whitespace and
         ' a sign are allowed, but thousands separators are not. Values outside the Int32 range
         ' give False.
-        Return (Integer.TryParse(inputString, myInt))
+        Return Integer.TryParse(input, result)
     End Function
 
     ''' <summary>
