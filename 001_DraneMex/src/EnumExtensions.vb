@@ -13,7 +13,7 @@ Public Module EnumExtensions
         Dim result As New List(Of String)
         For Each name In namen
             name = name.Trim()
-            Dim attributes As DescriptionAttribute() = value.[GetType]().GetField(name)?.GetCustomAttributes(GetType(DescriptionAttribute), False)
+            Dim attributes As DescriptionAttribute() = value.GetType().GetField(name)?.GetCustomAttributes(GetType(DescriptionAttribute), False)
             If attributes?.Length > 0 Then
                 result.Add(attributes(0).Description)
             Else
@@ -22,7 +22,7 @@ Public Module EnumExtensions
                 result.Add(name)
             End If
         Next
-        Return String.Join(", ", result.ToArray())
+        Return String.Join(", ", result)
     End Function
 
     ''' <summary>
