@@ -4,7 +4,7 @@ Public Module IntegerExtentions
     ''' <summary>
     ''' Integer + T(enum) => Nullable(Of T)
     ''' </summary>
-    <Runtime.CompilerServices.Extension()>
+    <Extension()>
     Public Function ToEnumOrNothing(Of T As Structure)(input As Integer) As T?
         ' This goes through the string overload, so Enum.TryParse rules apply. A number that
         ' is not defined in T still yields a value.
@@ -14,7 +14,7 @@ Public Module IntegerExtentions
     ''' <summary>
     ''' Integer + T(enum) => T
     ''' </summary>
-    <Runtime.CompilerServices.Extension()>
+    <Extension()>
     Public Function ToEnumOrDefault(Of T As Structure)(input As Integer, defaultWaarde As T) As T
         Return StringExtensions.ToEnumOrDefault(Of T)(input.ToString(), defaultWaarde)
     End Function
@@ -22,7 +22,7 @@ Public Module IntegerExtentions
     ''' <summary>
     ''' Integer + T(enum) => T, exceptie bij een ongeldige waarde
     ''' </summary>
-    <Runtime.CompilerServices.Extension()>
+    <Extension()>
     Public Function ToEnumOrThrow(Of T As Structure)(input As Integer) As T
         ' The string overload rejects an undefined number only when T has no Flags attribute.
         Return StringExtensions.ToEnumOrThrow(Of T)(input.ToString())
