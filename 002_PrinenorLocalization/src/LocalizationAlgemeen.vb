@@ -6,15 +6,14 @@ Public Class LocalizationAlgemeen
     Public Function GetEnumValues() As List(Of String)
         Dim listEnums As New List(Of String)
         ' Type.IsPublic is false for nested types, so only top-level public enums are listed.
-        For Each e As Type In
+        For Each enumType As Type In
             Reflection.Assembly.GetExecutingAssembly.GetTypes _
-            .Where(Function(x) x.IsEnum AndAlso x.IsPublic).ToList
+            .Where(Function(x) x.IsEnum AndAlso x.IsPublic)
             ' Assembly-qualified names begin with the full type name, so this prefix check keeps
             ' only types in this namespace.
-            If e.AssemblyQualifiedName.StartsWith("Prinenor.Localization") = True Then
-                Dim names() As String = System.Enum.GetNames(e)
-                For Each mystr As String In names
-                    listEnums.Add(String.Format("{0}.{1}", e.FullName, mystr))
+            If enumType.AssemblyQualifiedName.StartsWith("Prinenor.Localization") Then
+                For Each name As String In System.Enum.GetNames(enumType)
+                    listEnums.Add(String.Format("{0}.{1}", enumType.FullName, name))
                 Next
             End If
         Next
