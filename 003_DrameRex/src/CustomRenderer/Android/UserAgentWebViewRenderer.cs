@@ -27,7 +27,7 @@ namespace CustomRenderer.Android
             {
                 // Appends to the platform's default user agent rather than replacing it, so pages
                 // can spot the app's browser and still see a normal WebView.
-                Control.Settings.UserAgentString = Control.Settings.UserAgentString + " DrameRex"; ;
+                Control.Settings.UserAgentString = Control.Settings.UserAgentString + " DrameRex";
             }
         }
     }
