@@ -105,7 +105,7 @@ public class DrameRexTests : IClassFixture<Api>
 
         DiContainer.Get<IAppIconHelper>().GenerateShortCutOpAndroidAsync();
 
-        var shortcut = (await Eventually(() => ShortcutManagerCompat.Pinned.Values.SingleOrDefault()));
+        var shortcut = await Eventually(() => ShortcutManagerCompat.Pinned.Values.SingleOrDefault());
         Assert.Equal("VV Blauw", shortcut.ShortLabel);
         Assert.Equal(File.ReadAllBytes(Path.Combine(AppContext.BaseDirectory, "logos", "vvblauw.png")), shortcut.Icon.Bitmap.Bytes);
         Assert.Equal((typeof(MainActivity), Intent.ActionMain, "1"), (shortcut.Intent.Component, shortcut.Intent.Action, shortcut.Intent.GetStringExtra("id")));
