@@ -11,7 +11,6 @@ using AndroidX.Core.Graphics.Drawable;
 using Xamarin.Essentials;
 using Xamarin.Forms;
 using Xamarin.Forms.Platform.Android;
-using IOPath = System.IO.Path;
 using static AndroidX.Core.Content.ContextCompat;
 using static AndroidX.Core.Content.PM.ShortcutManagerCompat;
 using Path = System.IO.Path;
