@@ -49,10 +49,10 @@ namespace DrameRex.Droid
 
             // GetIdentifier returns 0 when the resource is unknown, so the height is then left
             // uncorrected.
-            int statusBarHeight = Resources.GetIdentifier("status_bar_height", "dimen", "android");
+            int statusBarHeightId = Resources.GetIdentifier("status_bar_height", "dimen", "android");
 
-            if (statusBarHeight > 0)
-                DeviceSize.ScreenHeight -= Resources.GetDimensionPixelSize(statusBarHeight);
+            if (statusBarHeightId > 0)
+                DeviceSize.ScreenHeight -= Resources.GetDimensionPixelSize(statusBarHeightId);
 
             global::Xamarin.Forms.Forms.Init(this, bundle);
 
