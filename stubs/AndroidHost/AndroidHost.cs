@@ -22,7 +22,7 @@ public static class AndroidHost
     public static MainActivity Start(string api, string club, int width, int height, int statusBar, string model, int sdk)
     {
         Build.Model = model;
-        Build.VERSION.SdkInt = sdk;
+        Build.VERSION.SdkInt = (BuildVersionCodes)sdk;
         var resources = new Resources();
         resources.DisplayMetrics.WidthPixels = width;
         resources.DisplayMetrics.HeightPixels = height;

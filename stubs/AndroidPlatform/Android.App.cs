@@ -77,9 +77,14 @@ namespace Android.OS
 
         public static class VERSION
         {
-            public static int SdkInt { get; set; }
+            public static BuildVersionCodes SdkInt { get; set; }
         }
     }
+
+    /// <summary>
+    /// The API levels that the app names; the device may have any other.
+    /// </summary>
+    public enum BuildVersionCodes { Lollipop = 21, O = 26 }
 }
 
 namespace Android.Runtime

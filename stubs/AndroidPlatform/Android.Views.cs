@@ -88,7 +88,7 @@ namespace Android.Webkit
         /// The device's WebView user agent, made from the model and SDK level of the device.
         /// </summary>
         public string UserAgentString { get; set; } =
-            $"Mozilla/5.0 (Linux; Android SDK {Android.OS.Build.VERSION.SdkInt}; {Android.OS.Build.Model}; wv) AppleWebKit/537.36 (KHTML, like Gecko) Mobile Safari/537.36";
+            $"Mozilla/5.0 (Linux; Android SDK {(int)Android.OS.Build.VERSION.SdkInt}; {Android.OS.Build.Model}; wv) AppleWebKit/537.36 (KHTML, like Gecko) Mobile Safari/537.36";
 
         public void SetSupportMultipleWindows(bool support) => supportMultipleWindows = support;
         public bool SupportMultipleWindows() => supportMultipleWindows;

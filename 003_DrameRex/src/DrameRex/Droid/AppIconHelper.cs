@@ -64,7 +64,7 @@ namespace DrameRex.Droid
             RequestPinShortcut(currentActivity, shortcut, null);
 
             // Alleen tonen bij < Api26, anders wordt het namelijk gelijk getoond
-            if ((int)Build.VERSION.SdkInt < 26)
+            if (Build.VERSION.SdkInt < BuildVersionCodes.O)
                 Android.Widget.Toast.MakeText(Android.App.Application.Context,
                     "Snelkoppeling toegevoegd aan startscherm",
                     Android.Widget.ToastLength.Short)

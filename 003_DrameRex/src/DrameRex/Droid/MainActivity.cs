@@ -81,7 +81,7 @@ namespace DrameRex.Droid
             window.AddFlags(WindowManagerFlags.DrawsSystemBarBackgrounds);
 
             // SetStatusBarColor exists only from API 21.
-            if ((int)Android.OS.Build.VERSION.SdkInt >= 21)
+            if (Android.OS.Build.VERSION.SdkInt >= BuildVersionCodes.Lollipop)
             {
                 // Each channel is scaled by 0.8 and truncated: (51,102,204) becomes (40,81,163).
                 window.SetStatusBarColor(Darker(col, 0.8f));
