@@ -94,11 +94,11 @@ namespace FenveVel.ServiceModel
         /// The default is an empty array, so a new instance serializes as [] rather than null. Put,
         /// Get and Post requests inherit this default as well.
         /// </summary>
-        public virtual int[] FavorieteTeams { get; set; } = new List<int>().ToArray();
+        public virtual int[] FavorieteTeams { get; set; } = Array.Empty<int>();
         public virtual WebsiteGebruiker WebsiteGebruiker { get; set; }
         /// <summary>
-        /// This property holds a combination of the Flags bits above, such as 3 for Algemeen plus
-        /// Afgelastingen. Test membership with HasFlag or a bitwise AND, not with equality.
+        /// This property holds a combination of the AppGebruikerNotificatieCategorie Flags bits, such
+        /// as 3 for Algemeen plus Afgelastingen. Test membership with HasFlag or a bitwise AND, not with equality.
         /// </summary>
         public virtual AppGebruikerNotificatieCategorie NotificatieCategorieen { get; set; }
     }
