@@ -20,10 +20,10 @@ public static class FenveVelApi
 
     public static WebApplication Build(string url)
     {
-        var map = AppContext.BaseDirectory;
+        var folder = AppContext.BaseDirectory;
         // The keys are the club codes (KlantAfkorting); a club's LogoUrl is relative to this service.
         var clubs = new Dictionary<string, JsonElement>(
-            JsonSerializer.Deserialize<Dictionary<string, JsonElement>>(File.ReadAllText(Path.Combine(map, "clubs.json"))),
+            JsonSerializer.Deserialize<Dictionary<string, JsonElement>>(File.ReadAllText(Path.Combine(folder, "clubs.json"))),
             StringComparer.OrdinalIgnoreCase);
 
         var builder = WebApplication.CreateBuilder();
@@ -31,7 +31,7 @@ public static class FenveVelApi
         var app = builder.Build();
         app.UseStaticFiles(new StaticFileOptions
         {
-            FileProvider = new PhysicalFileProvider(Path.Combine(map, "logos")),
+            FileProvider = new PhysicalFileProvider(Path.Combine(folder, "logos")),
             RequestPath = "/logos",
         });
         app.MapGet("/json/reply/KlantDetails", (string klantAfkorting, HttpRequest request) =>
