@@ -98,7 +98,8 @@ namespace FenveVel.ServiceModel
         public virtual WebsiteGebruiker WebsiteGebruiker { get; set; }
         /// <summary>
         /// This property holds a combination of the AppGebruikerNotificatieCategorie Flags bits, such
-        /// as 3 for Algemeen plus Afgelastingen. Test membership with HasFlag or a bitwise AND, not with equality.
+        /// as 3 for Algemeen plus Afgelastingen. Test membership with HasFlag or a bitwise AND, not
+        /// with equality.
         /// </summary>
         public virtual AppGebruikerNotificatieCategorie NotificatieCategorieen { get; set; }
     }
